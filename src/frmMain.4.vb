@@ -2,6 +2,30 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Given 0, a first price inside the size's band; given a price, that price moved by a random
+    ''' fraction of at most the size's swing, so it stays above 0.
+    ''' </summary>
+    Public Function ChangePrice_Tiny(ByVal price As Double) As Double
+        If price = 0 Then Return 10 + rand.NextDouble() * 40 '$10 - $50
+        Return price * (1 + (rand.NextDouble() * 2 - 1) * 0.01) '±1%
+    End Function
+    Public Function ChangePrice_Small(ByVal price As Double) As Double
+        If price = 0 Then Return 50 + rand.NextDouble() * 50 '$50 - $100
+        Return price * (1 + (rand.NextDouble() * 2 - 1) * 0.02) '±2%
+    End Function
+    Public Function ChangePrice_Medium(ByVal price As Double) As Double
+        If price = 0 Then Return 100 + rand.NextDouble() * 150 '$100 - $250
+        Return price * (1 + (rand.NextDouble() * 2 - 1) * 0.03) '±3%
+    End Function
+    Public Function ChangePrice_Large(ByVal price As Double) As Double
+        If price = 0 Then Return 250 + rand.NextDouble() * 250 '$250 - $500
+        Return price * (1 + (rand.NextDouble() * 2 - 1) * 0.04) '±4%
+    End Function
+    Public Function ChangePrice_Huge(ByVal price As Double) As Double
+        If price = 0 Then Return 500 + rand.NextDouble() * 500 '$500 - $1,000
+        Return price * (1 + (rand.NextDouble() * 2 - 1) * 0.05) '±5%
+    End Function
+    ''' <summary>
     '''  삼성, 애플 소송: 갤럭시, 아이폰 1.5%씩 하락
     ''' </summary>
     Public Sub SamsungAppleSueEvent_U()
