@@ -131,5 +131,26 @@ Partial Public Class frmMain
         End If
     End Sub
 #Region "Menu"
+    Private Sub menuFileExit_Click(sender As Object, e As EventArgs) Handles menuFileExit.Click
+        Me.Close()
+    End Sub
+
+    ' The login form stays hidden behind this one, so closing the market screen closes it too,
+    ' and with it the game.
+    Private Sub frmMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        frmLogin.Close()
+    End Sub
+
+    Private Sub menuSettingsCheat_Click(sender As Object, e As EventArgs) Handles menuSettingsCheat.Click
+        frmCheat.Show()
+    End Sub
+
+    Private Sub menuToolsCalculator_Click(sender As Object, e As EventArgs) Handles menuToolsCalculator.Click
+        frmCalculator.Show()
+    End Sub
+
+    Private Sub menuHelpRules_Click(sender As Object, e As EventArgs) Handles menuHelpRules.Click
+        frmRule.Show()
+    End Sub
 #End Region
 End Class

@@ -48,7 +48,7 @@ Public MustInherit Class FormsTest
 
     Protected Shared Sub SetField(target As Object, name As String, value As Object)
         Dim info = target.GetType().GetField(name, Hidden)
-        info.SetValue(target, Convert.ChangeType(value, info.FieldType))
+        info.SetValue(target, If(TypeOf value Is IConvertible, Convert.ChangeType(value, info.FieldType), value))
     End Sub
 
     ''' <summary>
@@ -76,4 +76,30 @@ Public MustInherit Class FormsTest
         Raise(Forms.frmLogin, "btnLogin_Click")
         Return Application.OpenForms.OfType(Of StockWar.frmMain)().SingleOrDefault()
     End Function
+
+    ''' <summary>
+    ''' Logs in, stops the calendar so that only the test moves it, and makes every ChangePrice step
+    ''' keep its price, so that only the rules under test change the prices.
+    ''' </summary>
+    Protected Function SteadyMarket(Optional name As String = "Alex") As StockWar.frmMain
+        Dim market = LogIn(name)
+        market.TimerCalender.Stop()
+        SetField(market, "rand", New Steady())
+        Return market
+    End Function
+
+    ''' <summary>Runs the tick that ends the day after yesterday; returns the message boxes it shows.</summary>
+    Protected Shared Function EndDay(market As StockWar.frmMain, yesterday As String) As List(Of String)
+        market.lblMonths.Text = yesterday
+        SetField(market, "TimerCount", 1199)
+        Return Boxes(Sub() Raise(market, "TimerCalender_Tick"))
+    End Function
+
+    Private Class Steady
+        Inherits Random
+
+        Protected Overrides Function Sample() As Double
+            Return 0.5
+        End Function
+    End Class
 End Class
