@@ -46,7 +46,7 @@ Partial Public Class frmMain
     Dim Holding20 As Integer = 0
     'This is a boolean type variable which makes sure that the user can only sell half of his stocks with one click. 
     Dim ChangeSwitch As Boolean = True
-    'Just a test variable, nothing to really look at. Doesn't do anything. 
+    'True while the in-game clock is paused from PicTime
     Dim PicTimeCounter As Boolean = False
     'Numbers at the end of each company is the number of items bought. This can be used to create Rare Items. 
     Public SamsungAppleSue As Integer = 0

@@ -1286,4 +1286,41 @@ Partial Public Class frmMain
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Shows the player's name and the badge of the level the wallet has reached, once a second.
+    ''' </summary>
+    Private Sub TimerLevelUpdater_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerLevelUpdater.Tick
+        lblUser.Text = UserName
+
+        If MyWallet >= 1000000 Then
+            PicLevel.BackgroundImage = PicLevelRainbow.BackgroundImage
+        ElseIf MyWallet >= 500000 Then
+            PicLevel.BackgroundImage = PicLevelDiamond.BackgroundImage
+        ElseIf MyWallet >= 250000 Then
+            PicLevel.BackgroundImage = PicLevelEmerald.BackgroundImage
+        ElseIf MyWallet >= 100000 Then
+            PicLevel.BackgroundImage = PicLevelGold.BackgroundImage
+        ElseIf MyWallet >= 50000 Then
+            PicLevel.BackgroundImage = PicLevelSilver.BackgroundImage
+        ElseIf MyWallet >= 20000 Then
+            PicLevel.BackgroundImage = PicLevelBronze.BackgroundImage
+        Else
+            PicLevel.BackgroundImage = PicLevelNone.BackgroundImage
+        End If
+        PicLevel.Visible = True
+    End Sub
+
+    'Pauses the in-game clock, or resumes it when it is paused
+    Private Sub PicTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTime.Click
+        If PicTimeCounter = False Then
+            TimerCalender.Stop()
+            PicTime.BackgroundImage = PicStart.BackgroundImage
+            PicTimeCounter = True
+        Else
+            TimerCalender.Start()
+            PicTime.BackgroundImage = PicPause.BackgroundImage
+            PicTimeCounter = False
+        End If
+    End Sub
 End Class

@@ -95,11 +95,18 @@ Public MustInherit Class FormsTest
         Return Boxes(Sub() Raise(market, "TimerCalender_Tick"))
     End Function
 
-    Private Class Steady
+    ''' <summary>A generator that always draws the same sample: 0.5 keeps a price, more raises it, less lowers it.</summary>
+    Protected Class Steady
         Inherits Random
 
+        Private ReadOnly Fixed As Double
+
+        Public Sub New(Optional draw As Double = 0.5)
+            Fixed = draw
+        End Sub
+
         Protected Overrides Function Sample() As Double
-            Return 0.5
+            Return Fixed
         End Function
     End Class
 End Class
