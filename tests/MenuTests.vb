@@ -72,7 +72,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub Calculator_WorksOutAndChainsResults_ClearsAndTicksOneColour()
+    Public Sub Calculator_WorksOutEachOperation_ChainsResults_ClearsAndTicksOneColour()
         Raise(SteadyMarket(), "menuToolsCalculator_Click")
         Dim calc = Forms.frmCalculator
         Assert.True(calc.Visible)
@@ -87,6 +87,10 @@ Public Class MenuTests
         press("Clear")
         Assert.Equal("", calc.RichTextBox1.Text)
         Assert.True(calc.btnAdd.Enabled)
+        press("Nine Substract Four Result")
+        Assert.Equal("5", calc.RichTextBox1.Text)
+        press("Clear One Divide Four Result")
+        Assert.Equal("0.25", calc.RichTextBox1.Text)
 
         Raise(calc, "mnuSettingsColorRed_Click")
         Raise(calc, "mnuSettingsColorPink_Click")
