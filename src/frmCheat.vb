@@ -29,7 +29,6 @@ Public Class frmCheat
             ' still applies it and counts the use, but shows no message.
             If frmMain.lang = "ENG" Then
                 frmMain.lblMoney.Text = frmMain.MyWallet.ToString("C")
-                frmMain.CheaterCount += 1
                 MsgBox("Success. You picked up $100,000 on the street.", MsgBoxStyle.Exclamation, "Stock War Cheat")
             ElseIf frmMain.lang = "KOR" Then
                 frmMain.lblMoney.Text = frmMain.MyWallet.ToString("￦##,##.##K")

@@ -24,6 +24,7 @@ Public Class MenuTests
         Assert.Equal(110000D, market.MyWallet)
         Assert.Equal("$110,000.00", market.lblMoney.Text)
         Assert.Equal("", cheat.txtFirstAnswer.Text)
+        Assert.Equal(1, market.CheaterCount)
     End Sub
 
     <Fact>
