@@ -80,8 +80,8 @@ Partial Public Class frmMain
                     ' The amount is followed by a literal ",000", so an intSalary of 300 reads as
                     ' ￦300,000 in the message. The wallet label shows the same number of units.
                     MsgBox("이번달 월급으로 ￦" & intSalary & ",000원을 받았습니다.", MsgBoxStyle.Information, "주식 전쟁 월급")
-                    ' This shows 1234.5 as "￦1,234.5", with no K suffix.
-                    lblMoney.Text = MyWallet.ToString("￦##,##.##")
+                    ' This shows 1234.5 as "￦1,234.5K".
+                    lblMoney.Text = MyWallet.ToString("￦##,##.##K")
                 End If
 
                 ' Resetting here keeps SalaryCount between 0 and 30 outside this block.
@@ -167,67 +167,86 @@ Partial Public Class frmMain
                 'Market Open
                 BuySellEnabledTrue()
 
-                ' A centre-aligned holding box turns off that row's buy and sell buttons. The
-                ' chain checks rows 1 to 20 in order and acts on the first match. It runs after
-                ' BuySellEnabledTrue, so these settings are the ones left standing for the tick.
+                ' A centre-aligned holding box turns off that row's buy and sell buttons, for
+                ' every such row. This runs after BuySellEnabledTrue, so these settings are the
+                ' ones left standing for the tick.
                 If txtHolding1.TextAlign = HorizontalAlignment.Center Then
                     btnBuy1.Enabled = False
                     btnSell1.Enabled = False
-                ElseIf txtHolding2.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding2.TextAlign = HorizontalAlignment.Center Then
                     btnBuy2.Enabled = False
                     btnSell2.Enabled = False
-                ElseIf txtHolding3.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding3.TextAlign = HorizontalAlignment.Center Then
                     btnBuy3.Enabled = False
                     btnSell3.Enabled = False
-                ElseIf txtHolding4.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding4.TextAlign = HorizontalAlignment.Center Then
                     btnBuy4.Enabled = False
                     btnSell4.Enabled = False
-                ElseIf txtHolding5.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding5.TextAlign = HorizontalAlignment.Center Then
                     btnBuy5.Enabled = False
                     btnSell5.Enabled = False
-                ElseIf txtHolding6.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding6.TextAlign = HorizontalAlignment.Center Then
                     btnBuy6.Enabled = False
                     btnSell6.Enabled = False
-                ElseIf txtHolding7.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding7.TextAlign = HorizontalAlignment.Center Then
                     btnBuy7.Enabled = False
                     btnSell7.Enabled = False
-                ElseIf txtHolding8.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding8.TextAlign = HorizontalAlignment.Center Then
                     btnBuy8.Enabled = False
                     btnSell8.Enabled = False
-                ElseIf txtHolding9.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding9.TextAlign = HorizontalAlignment.Center Then
                     btnBuy9.Enabled = False
                     btnSell9.Enabled = False
-                ElseIf txtHolding10.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding10.TextAlign = HorizontalAlignment.Center Then
                     btnBuy10.Enabled = False
                     btnSell10.Enabled = False
-                ElseIf txtHolding11.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding11.TextAlign = HorizontalAlignment.Center Then
                     btnBuy11.Enabled = False
                     btnSell11.Enabled = False
-                ElseIf txtHolding12.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding12.TextAlign = HorizontalAlignment.Center Then
                     btnBuy12.Enabled = False
                     btnSell12.Enabled = False
-                ElseIf txtHolding13.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding13.TextAlign = HorizontalAlignment.Center Then
                     btnBuy13.Enabled = False
                     btnSell13.Enabled = False
-                ElseIf txtHolding14.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding14.TextAlign = HorizontalAlignment.Center Then
                     btnBuy14.Enabled = False
                     btnSell14.Enabled = False
-                ElseIf txtHolding15.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding15.TextAlign = HorizontalAlignment.Center Then
                     btnBuy15.Enabled = False
                     btnSell15.Enabled = False
-                ElseIf txtHolding16.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding16.TextAlign = HorizontalAlignment.Center Then
                     btnBuy16.Enabled = False
                     btnSell16.Enabled = False
-                ElseIf txtHolding17.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding17.TextAlign = HorizontalAlignment.Center Then
                     btnBuy17.Enabled = False
                     btnSell17.Enabled = False
-                ElseIf txtHolding18.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding18.TextAlign = HorizontalAlignment.Center Then
                     btnBuy18.Enabled = False
                     btnSell18.Enabled = False
-                ElseIf txtHolding19.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding19.TextAlign = HorizontalAlignment.Center Then
                     btnBuy19.Enabled = False
                     btnSell19.Enabled = False
-                ElseIf txtHolding20.TextAlign = HorizontalAlignment.Center Then
+                End If
+                If txtHolding20.TextAlign = HorizontalAlignment.Center Then
                     btnBuy20.Enabled = False
                     btnSell20.Enabled = False
                 End If
@@ -244,13 +263,10 @@ Partial Public Class frmMain
 
 
             ' ChangeSwitch flips once per day block, weekends included. Prices live in two series,
-            ' BuyPriceN and BuyPriceNU. A weekday with ChangeSwitch False advances the first
-            ' series and a weekday with True advances the second, each stepping from its own last
-            ' value. The change shown is the freshly updated series minus the other one, which
-            ' holds the previous weekday's price. Across a weekend, Friday advances one series,
-            ' Saturday and Sunday advance none, and Monday advances the other. So Monday's new
-            ' price steps from its series' Thursday value, while its change is measured against
-            ' Friday's price.
+            ' BuyPriceN and BuyPriceNU. A weekday with ChangeSwitch False sets the first series
+            ' and a weekday with True sets the second, each stepping from the other series, which
+            ' holds the previous weekday's price. The change shown is the freshly updated series
+            ' minus the other one. The two weekend flips cancel, so Monday steps from Friday.
             If ChangeSwitch = False Then
                 ChangeSwitch = True
 
@@ -268,29 +284,29 @@ Partial Public Class frmMain
                 If ChangeSwitch = False Then
                     'Update TOMORROW
 
-                    BuyPrice1 = ChangePrice_Huge(BuyPrice1).ToString("n2")
+                    BuyPrice1 = ChangePrice_Huge(BuyPrice1U).ToString("n2")
                     ' Each price is formatted "n2" and assigned back, which stores it rounded to
                     ' two decimals. For example, 1234.567 becomes "1,234.57" and then 1234.57. The
                     ' formatting and the implicit parse back both use the current culture.
-                    BuyPrice2 = ChangePrice_Medium(BuyPrice2).ToString("n2")
-                    BuyPrice3 = ChangePrice_Small(BuyPrice3).ToString("n2")
-                    BuyPrice4 = ChangePrice_Small(BuyPrice4).ToString("n2")
-                    BuyPrice5 = ChangePrice_Large(BuyPrice5).ToString("n2")
-                    BuyPrice6 = ChangePrice_Tiny(BuyPrice6).ToString("n2")
-                    BuyPrice7 = ChangePrice_Medium(BuyPrice7).ToString("n2")
-                    BuyPrice8 = ChangePrice_Huge(BuyPrice8).ToString("n2")
-                    BuyPrice9 = ChangePrice_Medium(BuyPrice9).ToString("n2")
-                    BuyPrice10 = ChangePrice_Huge(BuyPrice10).ToString("n2")
-                    BuyPrice11 = ChangePrice_Tiny(BuyPrice11).ToString("n2")
-                    BuyPrice12 = ChangePrice_Large(BuyPrice12).ToString("n2")
-                    BuyPrice13 = ChangePrice_Huge(BuyPrice13).ToString("n2")
-                    BuyPrice14 = ChangePrice_Large(BuyPrice14).ToString("n2")
-                    BuyPrice15 = ChangePrice_Tiny(BuyPrice15).ToString("n2")
-                    BuyPrice16 = ChangePrice_Large(BuyPrice16).ToString("n2")
-                    BuyPrice17 = ChangePrice_Medium(BuyPrice17).ToString("n2")
-                    BuyPrice18 = ChangePrice_Large(BuyPrice18).ToString("n2")
-                    BuyPrice19 = ChangePrice_Small(BuyPrice19).ToString("n2")
-                    BuyPrice20 = ChangePrice_Medium(BuyPrice20).ToString("n2")
+                    BuyPrice2 = ChangePrice_Medium(BuyPrice2U).ToString("n2")
+                    BuyPrice3 = ChangePrice_Small(BuyPrice3U).ToString("n2")
+                    BuyPrice4 = ChangePrice_Small(BuyPrice4U).ToString("n2")
+                    BuyPrice5 = ChangePrice_Large(BuyPrice5U).ToString("n2")
+                    BuyPrice6 = ChangePrice_Tiny(BuyPrice6U).ToString("n2")
+                    BuyPrice7 = ChangePrice_Medium(BuyPrice7U).ToString("n2")
+                    BuyPrice8 = ChangePrice_Huge(BuyPrice8U).ToString("n2")
+                    BuyPrice9 = ChangePrice_Medium(BuyPrice9U).ToString("n2")
+                    BuyPrice10 = ChangePrice_Huge(BuyPrice10U).ToString("n2")
+                    BuyPrice11 = ChangePrice_Tiny(BuyPrice11U).ToString("n2")
+                    BuyPrice12 = ChangePrice_Large(BuyPrice12U).ToString("n2")
+                    BuyPrice13 = ChangePrice_Huge(BuyPrice13U).ToString("n2")
+                    BuyPrice14 = ChangePrice_Large(BuyPrice14U).ToString("n2")
+                    BuyPrice15 = ChangePrice_Tiny(BuyPrice15U).ToString("n2")
+                    BuyPrice16 = ChangePrice_Large(BuyPrice16U).ToString("n2")
+                    BuyPrice17 = ChangePrice_Medium(BuyPrice17U).ToString("n2")
+                    BuyPrice18 = ChangePrice_Large(BuyPrice18U).ToString("n2")
+                    BuyPrice19 = ChangePrice_Small(BuyPrice19U).ToString("n2")
+                    BuyPrice20 = ChangePrice_Medium(BuyPrice20U).ToString("n2")
 
                     'Samsung ♜ Apple Proxy War
 
@@ -414,7 +430,7 @@ Partial Public Class frmMain
                         txtBuyPrice19.Text = CDec(BuyPrice19.ToString("C")).ToString("￦##.##K")
                         txtSellPrice19.Text = CDec(SellPrice19.ToString("C")).ToString("￦##.##K")
                         txtBuyPrice20.Text = CDec(BuyPrice20.ToString("C")).ToString("￦##.##K")
-                        txtSellPrice20.Text = CDec(SellPrice20.ToString("n2")).ToString("￦##.##K")
+                        txtSellPrice20.Text = CDec(SellPrice20.ToString("C")).ToString("￦##.##K")
                     End If
 
                     ' The difference is turned into a Decimal through CStr and CDec, then shown
@@ -550,29 +566,29 @@ Partial Public Class frmMain
                     End If
 
                 ElseIf ChangeSwitch = True Then 'Update TODAY
-                    ' This is the same step for the U series. Each stock must use the same
+                    ' This is the same step into the U series. Each stock must use the same
                     ' ChangePrice variant here as in the BuyPrice list. Otherwise its two series
                     ' would move by different rules while the change box compares them.
-                    BuyPrice1U = ChangePrice_Huge(BuyPrice1U).ToString("n2")
-                    BuyPrice2U = ChangePrice_Medium(BuyPrice2U).ToString("n2")
-                    BuyPrice3U = ChangePrice_Small(BuyPrice3U).ToString("n2")
-                    BuyPrice4U = ChangePrice_Small(BuyPrice4U).ToString("n2")
-                    BuyPrice5U = ChangePrice_Large(BuyPrice5U).ToString("n2")
-                    BuyPrice6U = ChangePrice_Tiny(BuyPrice6U).ToString("n2")
-                    BuyPrice7U = ChangePrice_Medium(BuyPrice7U).ToString("n2")
-                    BuyPrice8U = ChangePrice_Huge(BuyPrice8U).ToString("n2")
-                    BuyPrice9U = ChangePrice_Medium(BuyPrice9U).ToString("n2")
-                    BuyPrice10U = ChangePrice_Huge(BuyPrice10U).ToString("n2")
-                    BuyPrice11U = ChangePrice_Tiny(BuyPrice11U).ToString("n2")
-                    BuyPrice12U = ChangePrice_Large(BuyPrice12U).ToString("n2")
-                    BuyPrice13U = ChangePrice_Huge(BuyPrice13U).ToString("n2")
-                    BuyPrice14U = ChangePrice_Large(BuyPrice14U).ToString("n2")
-                    BuyPrice15U = ChangePrice_Tiny(BuyPrice15U).ToString("n2")
-                    BuyPrice16U = ChangePrice_Large(BuyPrice16U).ToString("n2")
-                    BuyPrice17U = ChangePrice_Medium(BuyPrice17U).ToString("n2")
-                    BuyPrice18U = ChangePrice_Large(BuyPrice18U).ToString("n2")
-                    BuyPrice19U = ChangePrice_Small(BuyPrice19U).ToString("n2")
-                    BuyPrice20U = ChangePrice_Medium(BuyPrice20U).ToString("n2")
+                    BuyPrice1U = ChangePrice_Huge(BuyPrice1).ToString("n2")
+                    BuyPrice2U = ChangePrice_Medium(BuyPrice2).ToString("n2")
+                    BuyPrice3U = ChangePrice_Small(BuyPrice3).ToString("n2")
+                    BuyPrice4U = ChangePrice_Small(BuyPrice4).ToString("n2")
+                    BuyPrice5U = ChangePrice_Large(BuyPrice5).ToString("n2")
+                    BuyPrice6U = ChangePrice_Tiny(BuyPrice6).ToString("n2")
+                    BuyPrice7U = ChangePrice_Medium(BuyPrice7).ToString("n2")
+                    BuyPrice8U = ChangePrice_Huge(BuyPrice8).ToString("n2")
+                    BuyPrice9U = ChangePrice_Medium(BuyPrice9).ToString("n2")
+                    BuyPrice10U = ChangePrice_Huge(BuyPrice10).ToString("n2")
+                    BuyPrice11U = ChangePrice_Tiny(BuyPrice11).ToString("n2")
+                    BuyPrice12U = ChangePrice_Large(BuyPrice12).ToString("n2")
+                    BuyPrice13U = ChangePrice_Huge(BuyPrice13).ToString("n2")
+                    BuyPrice14U = ChangePrice_Large(BuyPrice14).ToString("n2")
+                    BuyPrice15U = ChangePrice_Tiny(BuyPrice15).ToString("n2")
+                    BuyPrice16U = ChangePrice_Large(BuyPrice16).ToString("n2")
+                    BuyPrice17U = ChangePrice_Medium(BuyPrice17).ToString("n2")
+                    BuyPrice18U = ChangePrice_Large(BuyPrice18).ToString("n2")
+                    BuyPrice19U = ChangePrice_Small(BuyPrice19).ToString("n2")
+                    BuyPrice20U = ChangePrice_Medium(BuyPrice20).ToString("n2")
 
                     'Samsung ♜ Apple Proxy War
                     SamsungAppleSueEvent_U()

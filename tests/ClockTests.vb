@@ -65,8 +65,13 @@ Public Class ClockTests
         Dim opening = CDec(Field(market, "BuyPrice1U"))
 
         SetField(market, "rand", New Steady(0.9))
+        market.txtHolding2.TextAlign = HorizontalAlignment.Center
+        market.txtHolding3.TextAlign = HorizontalAlignment.Center
         EndDay(market, "Wednesday")
         Dim risen = CDec(Field(market, "BuyPrice1"))
+
+        Assert.False(market.btnBuy2.Enabled Or market.btnSell2.Enabled Or market.btnBuy3.Enabled Or market.btnSell3.Enabled)
+        Assert.True(market.btnBuy1.Enabled)
 
         Assert.Equal(Math.Round(opening * 1.04D, 2, MidpointRounding.AwayFromZero), risen)
         Assert.Equal((risen - opening).ToString("n2"), market.txtChange1.Text)
@@ -81,7 +86,7 @@ Public Class ClockTests
         Dim fallen = CDec(Field(market, "BuyPrice1U"))
 
         Assert.Equal("Friday", market.lblMonths.Text)
-        Assert.Equal(Math.Round(opening * 0.96D, 2, MidpointRounding.AwayFromZero), fallen)
+        Assert.Equal(Math.Round(risen * 0.96D, 2, MidpointRounding.AwayFromZero), fallen)
         Assert.Equal(Drawing.Color.Blue, market.txtChange1.ForeColor)
         Assert.Same(market.PicDecrease.BackgroundImage, market.PictureBox1.BackgroundImage)
         Assert.Equal(fallen.ToString("C"), market.txtWeekMin1.Text)
@@ -114,6 +119,7 @@ Public Class ClockTests
         Assert.Equal("Open", market.lblStatus.Text)
         Assert.Same(market.PicOpen.BackgroundImage, market.PicStatus.BackgroundImage)
         Assert.True(market.btnBuy1.Enabled AndAlso market.btnSell20.Enabled)
+        Assert.Equal(Math.Round(thursday * 1.04D, 2, MidpointRounding.AwayFromZero), CDec(Field(market, "BuyPrice1U")))
     End Sub
 
     <Fact>
