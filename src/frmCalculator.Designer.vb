@@ -374,7 +374,7 @@ Partial Class frmCalculator
         '
         'frmCalculator
         '
-        Me.AcceptButton = Me.btnClear
+        Me.AcceptButton = Me.btnResult
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.Control

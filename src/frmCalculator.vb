@@ -139,6 +139,7 @@ Public Class frmCalculator
     Private Sub btnResult_Click(sender As Object, e As EventArgs) Handles btnResult.Click
 
         SecondNumber = Val(TextBox1.Text)
+        AnswerNumber = SecondNumber
         If ArithmeticProcess = "+" Then
             AnswerNumber = FirstNumber + SecondNumber
         End If
@@ -164,8 +165,8 @@ Public Class frmCalculator
     End Sub
 
     ''' <summary>
-    ''' Each Focus call moves the focus on, so only the last one, btnClear, ends up focused. Because
-    ''' btnClear is also the AcceptButton, Enter then presses C.
+    ''' Each Focus call moves the focus on, so only the last one, btnClear, ends up focused, and
+    ''' Enter then presses C rather than the AcceptButton, btnResult.
     ''' </summary>
     Sub Focusing()
         btnOne.Focus()
@@ -204,6 +205,7 @@ Public Class frmCalculator
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
         RichTextBox1.Clear()
         TextBox1.Clear()
+        ArithmeticProcess = ""
         OperationTrue()
     End Sub
 
