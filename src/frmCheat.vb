@@ -37,7 +37,7 @@ Public Class frmCheat
             ClearTextBoxesAndIncreaseCheaterCount()
         ElseIf txtFirstAnswer.Text = "IHATEH" And txtSecondAnswer.Text = "IGHTAX" Then
             ' Compounds on each use: a tax of 1000 becomes 935, then about 874 after a second use.
-            frmMain.intTax *= 0.935
+            frmMain.TaxRate *= 0.935
             If frmMain.lang = "ENG" Then
                 MsgBox("Success. You hacked into National Tax Service system. (6.5% reduction in tax from next month.)", MsgBoxStyle.Exclamation, "Stock War Cheat")
             ElseIf frmMain.lang = "KOR" Then

@@ -18,9 +18,9 @@ Partial Public Class frmMain
     Public SalaryCount As Integer = 0
     Public intSalary As Integer = 500
     ''' <summary>
-    ''' This holds a fraction despite its name: 0.035 is 3.5%, so 350 on 10000.
+    ''' A fraction of the price: 0.035 is 3.5%, so 350 on 10000.
     ''' </summary>
-    Public intTax As Decimal = 0.035
+    Public TaxRate As Decimal = 0.035
     Public MyWallet As Decimal = 10000 '- Debugging Money ...
 
     'This is the holding system variables, holding is used to confirm if the use brought a specific stock already or not. Could be improved. 

@@ -20,7 +20,7 @@ Public Class MarketLoadTests
             Dim band = Bands(Sizes(n - 1))
             Assert.InRange(buy, band(0), band(1))
             Assert.Equal(buy, CDec(Field(market, "BuyPrice" & n)))
-            Assert.Equal(Math.Round(buy - buy * market.intTax, 2, MidpointRounding.AwayFromZero), sell)
+            Assert.Equal(Math.Round(buy - buy * market.TaxRate, 2, MidpointRounding.AwayFromZero), sell)
             Assert.Equal(buy.ToString("C"), market.Controls.Find("txtBuyPrice" & n, True).Single().Text)
             Assert.Equal(sell.ToString("C"), market.Controls.Find("txtSellPrice" & n, True).Single().Text)
             Assert.Equal(buy.ToString("C"), market.Controls.Find("txtWeekMin" & n, True).Single().Text)

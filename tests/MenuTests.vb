@@ -37,7 +37,7 @@ Public Class MenuTests
         Assert.Equal({"Stock War Cheat: Oops, that does not work. Make sure you type it correctly."}, shown)
         Assert.Equal(10000D, market.MyWallet)
         Assert.Equal(0, market.CheaterCount)
-        Assert.Equal(0.035D, market.intTax)
+        Assert.Equal(0.035D, market.TaxRate)
         Assert.Equal("REATOX", cheat.txtSecondAnswer.Text)
     End Sub
 
@@ -50,10 +50,10 @@ Public Class MenuTests
         Enter(cheat, "IAMPRO", "MOTEDX")
         EndDay(market, "Wednesday")
 
-        Assert.Equal(0.035D * 0.935D, market.intTax)
+        Assert.Equal(0.035D * 0.935D, market.TaxRate)
         Assert.Equal(625, market.intSalary)
         Dim buy = CDec(Field(market, "BuyPrice1"))
-        Assert.Equal(Math.Round(buy - buy * market.intTax, 2, MidpointRounding.AwayFromZero), CDec(Field(market, "SellPrice1")))
+        Assert.Equal(Math.Round(buy - buy * market.TaxRate, 2, MidpointRounding.AwayFromZero), CDec(Field(market, "SellPrice1")))
         Assert.Equal(2, market.CheaterCount)
     End Sub
 
