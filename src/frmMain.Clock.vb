@@ -95,59 +95,59 @@ Partial Public Class frmMain
                 ' The label holds a weekday name in the current language. A name that matches none
                 ' of the seven, such as one left over in the other language, leaves the day
                 ' unchanged.
-                If lblMonths.Text = "Monday" Then
-                    lblMonths.Text = "Tuesday"
+                If lblWeekday.Text = "Monday" Then
+                    lblWeekday.Text = "Tuesday"
 
-                ElseIf lblMonths.Text = "Tuesday" Then
-                    lblMonths.Text = "Wednesday"
+                ElseIf lblWeekday.Text = "Tuesday" Then
+                    lblWeekday.Text = "Wednesday"
 
-                ElseIf lblMonths.Text = "Wednesday" Then
-                    lblMonths.Text = "Thursday"
+                ElseIf lblWeekday.Text = "Wednesday" Then
+                    lblWeekday.Text = "Thursday"
 
-                ElseIf lblMonths.Text = "Thursday" Then
-                    lblMonths.Text = "Friday"
+                ElseIf lblWeekday.Text = "Thursday" Then
+                    lblWeekday.Text = "Friday"
 
-                ElseIf lblMonths.Text = "Friday" Then
-                    lblMonths.Text = "Saturday"
+                ElseIf lblWeekday.Text = "Friday" Then
+                    lblWeekday.Text = "Saturday"
 
-                ElseIf lblMonths.Text = "Saturday" Then
-                    lblMonths.Text = "Sunday"
+                ElseIf lblWeekday.Text = "Saturday" Then
+                    lblWeekday.Text = "Sunday"
 
-                ElseIf lblMonths.Text = "Sunday" Then
-                    lblMonths.Text = "Monday"
+                ElseIf lblWeekday.Text = "Sunday" Then
+                    lblWeekday.Text = "Monday"
 
                 End If
 
             ElseIf lang = "KOR" Then
                 ' Korean names cycle the same way. The open/closed and price checks below test the
                 ' names of both languages.
-                If lblMonths.Text = "월요일" Then
-                    lblMonths.Text = "화요일"
+                If lblWeekday.Text = "월요일" Then
+                    lblWeekday.Text = "화요일"
 
-                ElseIf lblMonths.Text = "화요일" Then
-                    lblMonths.Text = "수요일"
+                ElseIf lblWeekday.Text = "화요일" Then
+                    lblWeekday.Text = "수요일"
 
-                ElseIf lblMonths.Text = "수요일" Then
-                    lblMonths.Text = "목요일"
+                ElseIf lblWeekday.Text = "수요일" Then
+                    lblWeekday.Text = "목요일"
 
-                ElseIf lblMonths.Text = "목요일" Then
-                    lblMonths.Text = "금요일"
+                ElseIf lblWeekday.Text = "목요일" Then
+                    lblWeekday.Text = "금요일"
 
-                ElseIf lblMonths.Text = "금요일" Then
-                    lblMonths.Text = "토요일"
+                ElseIf lblWeekday.Text = "금요일" Then
+                    lblWeekday.Text = "토요일"
 
-                ElseIf lblMonths.Text = "토요일" Then
-                    lblMonths.Text = "일요일"
+                ElseIf lblWeekday.Text = "토요일" Then
+                    lblWeekday.Text = "일요일"
 
-                ElseIf lblMonths.Text = "일요일" Then
-                    lblMonths.Text = "월요일"
+                ElseIf lblWeekday.Text = "일요일" Then
+                    lblWeekday.Text = "월요일"
 
                 End If
             End If
 
             ' This check runs after the day has advanced, so the status reflects the new day.
             ' Names in both languages are tested, whatever lang holds.
-            If lblMonths.Text = "Sunday" Or lblMonths.Text = "Saturday" Or lblMonths.Text = "일요일" Or lblMonths.Text = "토요일" Then
+            If lblWeekday.Text = "Sunday" Or lblWeekday.Text = "Saturday" Or lblWeekday.Text = "일요일" Or lblWeekday.Text = "토요일" Then
                 'Market Closed
                 BuySellEnabledFalse()
 
@@ -278,7 +278,7 @@ Partial Public Class frmMain
 
 
             'Maintenance daily price every Mondays - Fridays
-            If lblMonths.Text = "Monday" Or lblMonths.Text = "Tuesday" Or lblMonths.Text = "Wednesday" Or lblMonths.Text = "Thursday" Or lblMonths.Text = "Friday" Or lblMonths.Text = "월요일" Or lblMonths.Text = "화요일" Or lblMonths.Text = "수요일" Or lblMonths.Text = "목요일" Or lblMonths.Text = "금요일" Then
+            If lblWeekday.Text = "Monday" Or lblWeekday.Text = "Tuesday" Or lblWeekday.Text = "Wednesday" Or lblWeekday.Text = "Thursday" Or lblWeekday.Text = "Friday" Or lblWeekday.Text = "월요일" Or lblWeekday.Text = "화요일" Or lblWeekday.Text = "수요일" Or lblWeekday.Text = "목요일" Or lblWeekday.Text = "금요일" Then
 
                 'Update new prices into how much stock change
                 If ChangeSwitch = False Then
@@ -1089,7 +1089,7 @@ Partial Public Class frmMain
             ' This runs after the colour step because CDec cannot parse a value ending in "K".
             ' Text carrying the suffix is always rewritten before it is parsed again: the next
             ' weekday block writes a fresh "n2" value and a weekend block writes "0".
-            If lang = "KOR" And lblMonths.Text = "월요일" Or lblMonths.Text = "화요일" Or lblMonths.Text = "수요일" Or lblMonths.Text = "목요일" Or lblMonths.Text = "금요일" Then
+            If lang = "KOR" And lblWeekday.Text = "월요일" Or lblWeekday.Text = "화요일" Or lblWeekday.Text = "수요일" Or lblWeekday.Text = "목요일" Or lblWeekday.Text = "금요일" Then
                 'Change 1000+ to K | Monday - Friday only
                 txtChange1.Text &= "K"
                 txtChange2.Text &= "K"
@@ -1114,7 +1114,7 @@ Partial Public Class frmMain
             End If
 
             ' Sunday has no price step, so the weekly window restarts from the last updated price.
-            If lblMonths.Text = "Sunday" Or lblMonths.Text = "일요일" Then
+            If lblWeekday.Text = "Sunday" Or lblWeekday.Text = "일요일" Then
                 'Set all new minimum and maximum price at beginning of Sunday
 
                 If ChangeSwitch = False Then

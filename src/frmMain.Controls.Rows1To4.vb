@@ -26,7 +26,7 @@ Partial Class frmMain
     Friend WithEvents btnSell2 As System.Windows.Forms.Button
     Friend WithEvents TimerCalender As System.Windows.Forms.Timer
     Friend WithEvents lblCalender As System.Windows.Forms.Label
-    Friend WithEvents lblMonths As System.Windows.Forms.Label
+    Friend WithEvents lblWeekday As System.Windows.Forms.Label
     Friend WithEvents mnuFileLoad As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuFileSave As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuFileExit As System.Windows.Forms.ToolStripMenuItem

@@ -26,7 +26,7 @@ Partial Public Class frmMain
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.lblMoney = New System.Windows.Forms.Label()
         Me.lblUser = New System.Windows.Forms.Label()
-        Me.lblMonths = New System.Windows.Forms.Label()
+        Me.lblWeekday = New System.Windows.Forms.Label()
         Me.lblCalender = New System.Windows.Forms.Label()
         Me.PicLevel = New System.Windows.Forms.PictureBox()
         Me.PicClosed = New System.Windows.Forms.PictureBox()
@@ -496,7 +496,7 @@ Partial Public Class frmMain
         ' 
         Me.GroupBox1.Controls.Add(Me.lblMoney)
         Me.GroupBox1.Controls.Add(Me.lblUser)
-        Me.GroupBox1.Controls.Add(Me.lblMonths)
+        Me.GroupBox1.Controls.Add(Me.lblWeekday)
         Me.GroupBox1.Controls.Add(Me.lblCalender)
         Me.GroupBox1.Controls.Add(Me.PicLevel)
         Me.GroupBox1.Controls.Add(Me.PicClosed)
@@ -532,16 +532,16 @@ Partial Public Class frmMain
         Me.lblUser.TabIndex = 13
         Me.lblUser.Text = "..."
         ' 
-        ' lblMonths
+        ' lblWeekday
         ' 
-        Me.lblMonths.AutoSize = True
-        Me.lblMonths.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.lblMonths.Font = New System.Drawing.Font("MS Reference Sans Serif", 8F)
-        Me.lblMonths.Location = New System.Drawing.Point(589, 11)
-        Me.lblMonths.Name = "lblMonths"
-        Me.lblMonths.Size = New System.Drawing.Size(73, 15)
-        Me.lblMonths.TabIndex = 12
-        Me.lblMonths.Text = "Wednesday"
+        Me.lblWeekday.AutoSize = True
+        Me.lblWeekday.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblWeekday.Font = New System.Drawing.Font("MS Reference Sans Serif", 8F)
+        Me.lblWeekday.Location = New System.Drawing.Point(589, 11)
+        Me.lblWeekday.Name = "lblWeekday"
+        Me.lblWeekday.Size = New System.Drawing.Size(73, 15)
+        Me.lblWeekday.TabIndex = 12
+        Me.lblWeekday.Text = "Wednesday"
         ' 
         ' lblCalender
         ' 

@@ -34,7 +34,7 @@ Partial Public Class frmMain
         '불러오기, 설정 등 모든 메뉴들에서 한국어 사용자를 위한 언어 설정
         If lang = "ENG" Then
         ElseIf lang = "KOR" Then
-            lblMonths.Text = "수요일"
+            lblWeekday.Text = "수요일"
             menuFile.Text = "파일"
             menuFileLoad.Text = "불러오기"
             menuFileSave.Text = "저장하기"

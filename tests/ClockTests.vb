@@ -51,11 +51,11 @@ Public Class ClockTests
         For tick = 1 To 1199
             Raise(market, "TimerCalender_Tick")
         Next
-        Assert.Equal("Wednesday", market.lblMonths.Text)
+        Assert.Equal("Wednesday", market.lblWeekday.Text)
         Raise(market, "TimerCalender_Tick")
 
         Assert.Equal("1/2/2014", market.lblCalender.Text)
-        Assert.Equal("Thursday", market.lblMonths.Text)
+        Assert.Equal("Thursday", market.lblWeekday.Text)
         Assert.Equal(0, Field(market, "TimerCount"))
     End Sub
 
@@ -85,7 +85,7 @@ Public Class ClockTests
         EndDay(market, "Thursday")
         Dim fallen = CDec(Field(market, "BuyPrice1U"))
 
-        Assert.Equal("Friday", market.lblMonths.Text)
+        Assert.Equal("Friday", market.lblWeekday.Text)
         Assert.Equal(Math.Round(risen * 0.96D, 2, MidpointRounding.AwayFromZero), fallen)
         Assert.Equal(Drawing.Color.Blue, market.txtChange1.ForeColor)
         Assert.Same(market.PicDecrease.BackgroundImage, market.PictureBox1.BackgroundImage)
@@ -128,11 +128,11 @@ Public Class ClockTests
         Dim market = SteadyMarket()
 
         EndDay(market, "수요일")
-        Assert.Equal("목요일", market.lblMonths.Text)
+        Assert.Equal("목요일", market.lblWeekday.Text)
         Assert.Equal("개장중", market.lblStatus.Text)
 
         EndDay(market, "금요일")
-        Assert.Equal("토요일", market.lblMonths.Text)
+        Assert.Equal("토요일", market.lblWeekday.Text)
         Assert.Equal("폐장중", market.lblStatus.Text)
     End Sub
 

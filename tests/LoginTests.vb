@@ -46,7 +46,7 @@ Public Class LoginTests
         Assert.Equal("파일", market.menuFile.Text)
         Assert.Equal("매입", market.btnBuy20.Text)
         Assert.Equal("매도", market.btnSell1.Text)
-        Assert.Equal("수요일", market.lblMonths.Text)
+        Assert.Equal("수요일", market.lblWeekday.Text)
         Assert.Equal("￦10,000.00K", market.lblMoney.Text)
     End Sub
 

@@ -90,7 +90,7 @@ Public MustInherit Class FormsTest
 
     ''' <summary>Runs the tick that ends the day after yesterday; returns the message boxes it shows.</summary>
     Protected Shared Function EndDay(market As StockWar.frmMain, yesterday As String) As List(Of String)
-        market.lblMonths.Text = yesterday
+        market.lblWeekday.Text = yesterday
         SetField(market, "TimerCount", 1199)
         Return Boxes(Sub() Raise(market, "TimerCalender_Tick"))
     End Function
