@@ -1329,14 +1329,14 @@ Partial Public Class frmMain
 
     'Pauses the in-game clock, or resumes it when it is paused
     Private Sub PicTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicTime.Click
-        If PicTimeCounter = False Then
+        If ClockPaused = False Then
             TimerCalender.Stop()
             PicTime.BackgroundImage = PicStart.BackgroundImage
-            PicTimeCounter = True
+            ClockPaused = True
         Else
             TimerCalender.Start()
             PicTime.BackgroundImage = PicPause.BackgroundImage
-            PicTimeCounter = False
+            ClockPaused = False
         End If
     End Sub
 End Class

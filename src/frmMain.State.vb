@@ -44,10 +44,10 @@ Partial Public Class frmMain
     Dim Holding18 As Integer = 0
     Dim Holding19 As Integer = 0
     Dim Holding20 As Integer = 0
-    'This is a boolean type variable which makes sure that the user can only sell half of his stocks with one click. 
+    'True while the U series (BuyPriceNU, SellPriceNU) holds the current prices; each day block flips it.
     Dim ChangeSwitch As Boolean = True
     'True while the in-game clock is paused from PicTime
-    Dim PicTimeCounter As Boolean = False
+    Dim ClockPaused As Boolean = False
     'Numbers at the end of each company is the number of items bought. This can be used to create Rare Items. 
     Public SamsungAppleSue As Integer = 0
     Public TsunamiJapan As Integer = 0
