@@ -36,7 +36,7 @@ Partial Class frmLogin
         Me.menuSettingsLanguageEnglish = New System.Windows.Forms.ToolStripMenuItem()
         Me.menuSettingsLanguageKorean = New System.Windows.Forms.ToolStripMenuItem()
         Me.menuHelp = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuHelpRules = New System.Windows.Forms.ToolStripMenuItem()
+        Me.menuHelpRules = New System.Windows.Forms.ToolStripMenuItem()
         Me.menuHelpAbout = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFileLoad = New System.Windows.Forms.ToolStripMenuItem()
@@ -166,16 +166,16 @@ Partial Class frmLogin
         '
         'menuHelp
         '
-        Me.menuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuHelpRules, Me.menuHelpAbout})
+        Me.menuHelp.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.menuHelpRules, Me.menuHelpAbout})
         Me.menuHelp.Name = "menuHelp"
         Me.menuHelp.Size = New System.Drawing.Size(44, 19)
         Me.menuHelp.Text = "&Help"
         '
-        'mnuHelpRules
+        'menuHelpRules
         '
-        Me.mnuHelpRules.Name = "mnuHelpRules"
-        Me.mnuHelpRules.Size = New System.Drawing.Size(107, 22)
-        Me.mnuHelpRules.Text = "&Rules"
+        Me.menuHelpRules.Name = "menuHelpRules"
+        Me.menuHelpRules.Size = New System.Drawing.Size(107, 22)
+        Me.menuHelpRules.Text = "&Rules"
         '
         'menuHelpAbout
         '
@@ -330,7 +330,7 @@ Partial Class frmLogin
     Friend WithEvents menuSettingsLanguageEnglish As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menuSettingsLanguageKorean As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menuHelpAbout As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuHelpRules As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents menuHelpRules As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
 

@@ -29,7 +29,7 @@ Public Class frmLogin
         End If
     End Sub
 
-    Private Sub mmenuFileExit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuFileExit.Click
+    Private Sub menuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuFileExit.Click
         'when the user clicked exit on the menu strip, close the Form
         Me.Close()
     End Sub
@@ -51,7 +51,7 @@ Public Class frmLogin
     End Sub
 
     'when the user clicked the English Language, change all the control's text in English
-    Private Sub mnuSettingsLanguageEnglish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSettingsLanguageEnglish.Click
+    Private Sub menuSettingsLanguageEnglish_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSettingsLanguageEnglish.Click
         ' Unchecking both first leaves exactly one language checked.
         UncheckAllLang()
         menuSettingsLanguageEnglish.Checked = True
@@ -63,7 +63,7 @@ Public Class frmLogin
         menuSettings.Text = "&Settings"
         menuSettingsLanguage.Text = "&Language"
         menuHelp.Text = "&Help"
-        mnuHelpRules.Text = "&Rules"
+        menuHelpRules.Text = "&Rules"
         menuHelpAbout.Text = "&About"
         lblTitle.Text = "Stock War"
         lblName.Text = "Name:"
@@ -74,7 +74,7 @@ Public Class frmLogin
     End Sub
 
     'when the user clicked the Korean Language, change all the control's text in Korean (한국어)
-    Private Sub mnuSettingsLanguageKorean_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSettingsLanguageKorean.Click
+    Private Sub menuSettingsLanguageKorean_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuSettingsLanguageKorean.Click
         UncheckAllLang()
         menuSettingsLanguageKorean.Checked = True
 
@@ -84,7 +84,7 @@ Public Class frmLogin
         menuSettings.Text = "설정"
         menuSettingsLanguage.Text = "언어"
         menuHelp.Text = "도움말"
-        mnuHelpRules.Text = "게임 규칙"
+        menuHelpRules.Text = "게임 규칙"
         menuHelpAbout.Text = "소개"
         lblTitle.Text = "주식 전쟁"
         lblName.Text = "이름:"
@@ -94,7 +94,7 @@ Public Class frmLogin
     End Sub
 
     ' When the user cliked the Help -> Rules it shows the Rules to the player about how to play the Stock War
-    Private Sub mnuHelpRules_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpRules.Click
+    Private Sub menuHelpRules_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuHelpRules.Click
         frmRule.Show()
     End Sub
 End Class

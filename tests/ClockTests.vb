@@ -124,7 +124,7 @@ Public Class ClockTests
 
     <Fact>
     Public Sub Korean_WeekdaysCycleInKorean_AndSaturdayCloses()
-        Raise(Forms.frmLogin, "mnuSettingsLanguageKorean_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageKorean_Click")
         Dim market = SteadyMarket()
 
         EndDay(market, "수요일")

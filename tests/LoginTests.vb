@@ -30,7 +30,7 @@ Public Class LoginTests
 
     <Fact>
     Public Sub Korean_TurnsTheLoginTextsKorean_AndTheMarketOpensInKorean()
-        Raise(Forms.frmLogin, "mnuSettingsLanguageKorean_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageKorean_Click")
 
         Assert.Equal("KOR", Forms.frmLogin.lang)
         Assert.Equal("주식 전쟁 로그인", Forms.frmLogin.Text)
@@ -52,8 +52,8 @@ Public Class LoginTests
 
     <Fact>
     Public Sub English_AfterKorean_TurnsTheTextsBack()
-        Raise(Forms.frmLogin, "mnuSettingsLanguageKorean_Click")
-        Raise(Forms.frmLogin, "mnuSettingsLanguageEnglish_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageKorean_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageEnglish_Click")
 
         Assert.Equal("ENG", Forms.frmLogin.lang)
         Assert.Equal("Stock War Login", Forms.frmLogin.Text)
@@ -64,20 +64,20 @@ Public Class LoginTests
     <Fact>
     Public Sub About_ShowsTheDeveloper_InTheChosenLanguage()
         Assert.Equal({"Stock War Developer: Developer: Alex Morgan"}, Boxes(Sub() Raise(Forms.frmLogin, "menuHelpAbout_Click")))
-        Raise(Forms.frmLogin, "mnuSettingsLanguageKorean_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageKorean_Click")
         Assert.Equal({"주식 전쟁 개발자: 개발자: 알렉스 모건"}, Boxes(Sub() Raise(Forms.frmLogin, "menuHelpAbout_Click")))
     End Sub
 
     <Fact>
     Public Sub Rules_OpensTheRulesWindow_InTheChosenLanguage()
-        Raise(Forms.frmLogin, "mnuHelpRules_Click")
+        Raise(Forms.frmLogin, "menuHelpRules_Click")
         Dim rules = Application.OpenForms.OfType(Of StockWar.frmRule)().Single()
         Assert.Equal("Stock War Rules", rules.Text)
         Assert.Contains("$10,000", rules.lblRules.Text)
         rules.Close()
 
-        Raise(Forms.frmLogin, "mnuSettingsLanguageKorean_Click")
-        Raise(Forms.frmLogin, "mnuHelpRules_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageKorean_Click")
+        Raise(Forms.frmLogin, "menuHelpRules_Click")
         rules = Application.OpenForms.OfType(Of StockWar.frmRule)().Single()
         Assert.Equal("주식 전쟁 규칙", rules.Text)
         Assert.Contains("￦10,000K", rules.lblRules.Text)

@@ -104,7 +104,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub Menus_OpenTheirWindowsInThePlayersLanguage()
-        Raise(Forms.frmLogin, "mnuSettingsLanguageKorean_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageKorean_Click")
         Dim market = SteadyMarket()
 
         Raise(market, "menuHelpRules_Click")

@@ -60,7 +60,7 @@ Public Class TradeTests
 
     <Fact>
     Public Sub Korean_ShowsTheWalletInWon_AndRefusesInKorean()
-        Raise(Forms.frmLogin, "mnuSettingsLanguageKorean_Click")
+        Raise(Forms.frmLogin, "menuSettingsLanguageKorean_Click")
         Dim market = SteadyMarket()
 
         Trade(market, "btnBuy1", 1)
