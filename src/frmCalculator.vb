@@ -9,7 +9,6 @@ Public Class frmCalculator
     ''' Must match one of "+", "-", "x" or "/" exactly, as btnResult_Click compares these strings.
     ''' </summary>
     Dim ArithmeticProcess As String
-    Dim nextCalculation As Boolean
     Private Sub frmCalculator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Only the title and the menu texts change; the buttons show symbols and need no
         ' translation.
@@ -96,10 +95,7 @@ Public Class frmCalculator
         RichTextBox1.Text &= "+"
         ' Disabling the operators allows only one operator per expression; "=" or C enables them
         ' again.
-        nextCalculation = True
-        If nextCalculation Then
-            OperationFalse()
-        End If
+        OperationFalse()
 
     End Sub
 
@@ -108,10 +104,7 @@ Public Class frmCalculator
         TextBox1.Text = "0"
         ArithmeticProcess = "-"
         RichTextBox1.Text &= "-"
-        nextCalculation = True
-        If nextCalculation Then
-            OperationFalse()
-        End If
+        OperationFalse()
     End Sub
 
     Private Sub btnMultiply_Click(sender As Object, e As EventArgs) Handles btnMultiply.Click
@@ -119,10 +112,7 @@ Public Class frmCalculator
         TextBox1.Text = "0"
         ArithmeticProcess = "x"
         RichTextBox1.Text &= "x"
-        nextCalculation = True
-        If nextCalculation Then
-            OperationFalse()
-        End If
+        OperationFalse()
     End Sub
 
     Private Sub btnDivide_Click(sender As Object, e As EventArgs) Handles btnDivide.Click
@@ -130,10 +120,7 @@ Public Class frmCalculator
         TextBox1.Text = "0"
         ArithmeticProcess = "/"
         RichTextBox1.Text &= "/"
-        nextCalculation = True
-        If nextCalculation Then
-            OperationFalse()
-        End If
+        OperationFalse()
     End Sub
 
     Private Sub btnResult_Click(sender As Object, e As EventArgs) Handles btnResult.Click
@@ -192,7 +179,7 @@ Public Class frmCalculator
     ''' Clears every colour tick so the caller can set exactly one. CheckOnClick would otherwise
     ''' leave several ticked, or untick the current one when it is clicked again.
     ''' </summary>
-    Sub Checked()
+    Sub UncheckAllColors()
         mnuSettingsColorRed.Checked = False
         mnuSettingsColorYellow.Checked = False
         mnuSettingsColorGreen.Checked = False
@@ -225,7 +212,7 @@ Public Class frmCalculator
 
     Private Sub mnuSettingsColorRed_Click(sender As Object, e As EventArgs) Handles mnuSettingsColorRed.Click
         Me.BackColor = Color.Tomato
-        Checked()
+        UncheckAllColors()
         mnuSettingsColorRed.Checked = True
         ' This moves the focus from the menu back onto the buttons.
         Focusing()
@@ -233,42 +220,42 @@ Public Class frmCalculator
 
     Private Sub mnuSettingsColorYellow_Click(sender As Object, e As EventArgs) Handles mnuSettingsColorYellow.Click
         Me.BackColor = Color.Yellow
-        Checked()
+        UncheckAllColors()
         mnuSettingsColorYellow.Checked = True
         Focusing()
     End Sub
 
     Private Sub mnuSettingsColorGreen_Click(sender As Object, e As EventArgs) Handles mnuSettingsColorGreen.Click
         Me.BackColor = Color.Lime
-        Checked()
+        UncheckAllColors()
         mnuSettingsColorGreen.Checked = True
         Focusing()
     End Sub
 
     Private Sub mnuSettingsColorBlue_Click(sender As Object, e As EventArgs) Handles mnuSettingsColorBlue.Click
         Me.BackColor = Color.SkyBlue
-        Checked()
+        UncheckAllColors()
         mnuSettingsColorBlue.Checked = True
         Focusing()
     End Sub
 
     Private Sub mnuSettingsColorPink_Click(sender As Object, e As EventArgs) Handles mnuSettingsColorPink.Click
         Me.BackColor = Color.Pink
-        Checked()
+        UncheckAllColors()
         mnuSettingsColorPink.Checked = True
         Focusing()
     End Sub
 
     Private Sub mnuSettingsColorBlack_Click(sender As Object, e As EventArgs) Handles mnuSettingsColorBlack.Click
         Me.BackColor = Color.Black
-        Checked()
+        UncheckAllColors()
         mnuSettingsColorBlack.Checked = True
         Focusing()
     End Sub
 
     Private Sub mnuSettingsColorDefault_Click(sender As Object, e As EventArgs) Handles mnuSettingsColorDefault.Click
         Me.BackColor = Drawing.SystemColors.Control
-        Checked()
+        UncheckAllColors()
         mnuSettingsColorDefault.Checked = True
         Focusing()
     End Sub
