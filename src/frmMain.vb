@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.ToolStripItem
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
