@@ -35,8 +35,8 @@ Partial Public Class frmMain
             ' Only the ChangePrice result is rounded to cents. The factor is applied after that,
             ' so 123.45 at strength 1 becomes 121.59825. The "n2" text carries group separators
             ' and is read back by CDec under the current culture.
-            BuyPrice1U = CDec(ChangePrice_Huge(CDbl(BuyPrice1U)).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
-            BuyPrice13U = CDec(ChangePrice_Huge(CDbl(BuyPrice13U)).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
+            BuyPrice1U = CDec(ChangePrice_Huge(BuyPrice1U).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
+            BuyPrice13U = CDec(ChangePrice_Huge(BuyPrice13U).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
         End If
     End Sub
     ''' <summary>
@@ -46,8 +46,8 @@ Partial Public Class frmMain
     Public Sub SamsungAppleSueEvent()
         If SamsungAppleSue > 0 Then
             ' At this 1.5% rate the factor drops below zero from strength 67 on.
-            BuyPrice1 = CDec(ChangePrice_Huge(CDbl(BuyPrice1)).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
-            BuyPrice13 = CDec(ChangePrice_Huge(CDbl(BuyPrice13)).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
+            BuyPrice1 = CDec(ChangePrice_Huge(BuyPrice1).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
+            BuyPrice13 = CDec(ChangePrice_Huge(BuyPrice13).ToString("n2")) * CDec(1 - (0.015 * SamsungAppleSue))
         End If
     End Sub
     ''' <summary>
@@ -56,12 +56,12 @@ Partial Public Class frmMain
     Public Sub TsunamiJapanEvent_U()
         If TsunamiJapan > 0 Then
             ' At the 2% rate the factor falls to zero at strength 50.
-            BuyPrice5U = CDec(ChangePrice_Large(CDbl(BuyPrice5U)).ToString("n2")) * CDec(1 - (0.02 * TsunamiJapan))
+            BuyPrice5U = CDec(ChangePrice_Large(BuyPrice5U).ToString("n2")) * CDec(1 - (0.02 * TsunamiJapan))
         End If
     End Sub
     Public Sub TsunamiJapanEvent()
         If TsunamiJapan > 0 Then
-            BuyPrice5 = CDec(ChangePrice_Large(CDbl(BuyPrice5)).ToString("n2")) * CDec(1 - (0.02 * TsunamiJapan))
+            BuyPrice5 = CDec(ChangePrice_Large(BuyPrice5).ToString("n2")) * CDec(1 - (0.02 * TsunamiJapan))
         End If
     End Sub
     ''' <summary>
@@ -71,50 +71,50 @@ Partial Public Class frmMain
         If FastfoodBoom > 0 Then
             ' Each stock keeps its own ChangePrice size, and both versions of an event use the
             ' same size for it.
-            BuyPrice3U = CDec(ChangePrice_Small(CDbl(BuyPrice3U)).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
-            BuyPrice20U = CDec(ChangePrice_Medium(CDbl(BuyPrice20U)).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
+            BuyPrice3U = CDec(ChangePrice_Small(BuyPrice3U).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
+            BuyPrice20U = CDec(ChangePrice_Medium(BuyPrice20U).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
         End If
     End Sub
     Public Sub FastfoodBoomEvent()
         If FastfoodBoom > 0 Then
             ' Every call compounds on the last result. Three calls at strength 1 give 1.015^3 ≈
             ' 1.0457, before the ChangePrice steps.
-            BuyPrice3 = CDec(ChangePrice_Small(CDbl(BuyPrice3)).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
-            BuyPrice20 = CDec(ChangePrice_Medium(CDbl(BuyPrice20)).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
+            BuyPrice3 = CDec(ChangePrice_Small(BuyPrice3).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
+            BuyPrice20 = CDec(ChangePrice_Medium(BuyPrice20).ToString("n2")) * CDec(1 + (0.015 * FastfoodBoom))
         End If
     End Sub
     Public Sub InfoAgeEffectEvent_U()
         If InfoAgeEffect > 0 Then
             ' SamsungAppleSueEvent_U also lowers BuyPrice1U and BuyPrice13U. When both events run,
             ' each applies its own ChangePrice_Huge step and factor, so the effects stack.
-            BuyPrice1U = CDec(ChangePrice_Huge(CDbl(BuyPrice1U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice2U = CDec(ChangePrice_Medium(CDbl(BuyPrice2U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice6U = CDec(ChangePrice_Tiny(CDbl(BuyPrice6U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice8U = CDec(ChangePrice_Huge(CDbl(BuyPrice8U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice12U = CDec(ChangePrice_Large(CDbl(BuyPrice12U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice13U = CDec(ChangePrice_Huge(CDbl(BuyPrice13U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice14U = CDec(ChangePrice_Large(CDbl(BuyPrice14U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice15U = CDec(ChangePrice_Tiny(CDbl(BuyPrice15U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice16U = CDec(ChangePrice_Large(CDbl(BuyPrice16U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice17U = CDec(ChangePrice_Medium(CDbl(BuyPrice17U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice19U = CDec(ChangePrice_Small(CDbl(BuyPrice19U)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice1U = CDec(ChangePrice_Huge(BuyPrice1U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice2U = CDec(ChangePrice_Medium(BuyPrice2U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice6U = CDec(ChangePrice_Tiny(BuyPrice6U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice8U = CDec(ChangePrice_Huge(BuyPrice8U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice12U = CDec(ChangePrice_Large(BuyPrice12U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice13U = CDec(ChangePrice_Huge(BuyPrice13U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice14U = CDec(ChangePrice_Large(BuyPrice14U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice15U = CDec(ChangePrice_Tiny(BuyPrice15U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice16U = CDec(ChangePrice_Large(BuyPrice16U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice17U = CDec(ChangePrice_Medium(BuyPrice17U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice19U = CDec(ChangePrice_Small(BuyPrice19U).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
         End If
     End Sub
     Public Sub InfoAgeEffectEvent()
         If InfoAgeEffect > 0 Then
             ' SamsungAppleSueEvent also changes BuyPrice1 and BuyPrice13, so the order of the two
             ' calls changes where the cent rounding falls.
-            BuyPrice1 = CDec(ChangePrice_Huge(CDbl(BuyPrice1)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice2 = CDec(ChangePrice_Medium(CDbl(BuyPrice2)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice6 = CDec(ChangePrice_Tiny(CDbl(BuyPrice6)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice8 = CDec(ChangePrice_Huge(CDbl(BuyPrice8)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice12 = CDec(ChangePrice_Large(CDbl(BuyPrice12)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice13 = CDec(ChangePrice_Huge(CDbl(BuyPrice13)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice14 = CDec(ChangePrice_Large(CDbl(BuyPrice14)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice15 = CDec(ChangePrice_Tiny(CDbl(BuyPrice15)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice16 = CDec(ChangePrice_Large(CDbl(BuyPrice16)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice17 = CDec(ChangePrice_Medium(CDbl(BuyPrice17)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
-            BuyPrice19 = CDec(ChangePrice_Small(CDbl(BuyPrice19)).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice1 = CDec(ChangePrice_Huge(BuyPrice1).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice2 = CDec(ChangePrice_Medium(BuyPrice2).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice6 = CDec(ChangePrice_Tiny(BuyPrice6).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice8 = CDec(ChangePrice_Huge(BuyPrice8).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice12 = CDec(ChangePrice_Large(BuyPrice12).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice13 = CDec(ChangePrice_Huge(BuyPrice13).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice14 = CDec(ChangePrice_Large(BuyPrice14).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice15 = CDec(ChangePrice_Tiny(BuyPrice15).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice16 = CDec(ChangePrice_Large(BuyPrice16).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice17 = CDec(ChangePrice_Medium(BuyPrice17).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
+            BuyPrice19 = CDec(ChangePrice_Small(BuyPrice19).ToString("n2")) * CDec(1 + (0.015 * InfoAgeEffect))
         End If
     End Sub
     ''' <summary>
@@ -122,12 +122,12 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub MeetAlienEvent_U()
         If MeetAlien > 0 Then
-            BuyPrice11U = CDec(ChangePrice_Tiny(CDbl(BuyPrice11U)).ToString("n2")) * CDec(1 + (0.015 * MeetAlien))
+            BuyPrice11U = CDec(ChangePrice_Tiny(BuyPrice11U).ToString("n2")) * CDec(1 + (0.015 * MeetAlien))
         End If
     End Sub
     Public Sub MeetAlienEvent()
         If MeetAlien > 0 Then
-            BuyPrice11 = CDec(ChangePrice_Tiny(CDbl(BuyPrice11)).ToString("n2")) * CDec(1 + (0.015 * MeetAlien))
+            BuyPrice11 = CDec(ChangePrice_Tiny(BuyPrice11).ToString("n2")) * CDec(1 + (0.015 * MeetAlien))
         End If
     End Sub
 #Region "Menu"
