@@ -433,30 +433,29 @@ Partial Public Class frmMain
                         txtSellPrice20.Text = CDec(SellPrice20.ToString("C")).ToString("￦##.##K")
                     End If
 
-                    ' The difference is turned into a Decimal through CStr and CDec, then shown
-                    ' with "n2". For example, 10.50 − 12.25 gives "-1.75". The colour step below
-                    ' parses this text again with CDec, so at that point it must still be a plain
-                    ' number.
-                    txtChange1.Text = CDec(CStr(BuyPrice1 - BuyPrice1U)).ToString("n2")
-                    txtChange2.Text = CDec(CStr(BuyPrice2 - BuyPrice2U)).ToString("n2")
-                    txtChange3.Text = CDec(CStr(BuyPrice3 - BuyPrice3U)).ToString("n2")
-                    txtChange4.Text = CDec(CStr(BuyPrice4 - BuyPrice4U)).ToString("n2")
-                    txtChange5.Text = CDec(CStr(BuyPrice5 - BuyPrice5U)).ToString("n2")
-                    txtChange6.Text = CDec(CStr(BuyPrice6 - BuyPrice6U)).ToString("n2")
-                    txtChange7.Text = CDec(CStr(BuyPrice7 - BuyPrice7U)).ToString("n2")
-                    txtChange8.Text = CDec(CStr(BuyPrice8 - BuyPrice8U)).ToString("n2")
-                    txtChange9.Text = CDec(CStr(BuyPrice9 - BuyPrice9U)).ToString("n2")
-                    txtChange10.Text = CDec(CStr(BuyPrice10 - BuyPrice10U)).ToString("n2")
-                    txtChange11.Text = CDec(CStr(BuyPrice11 - BuyPrice11U)).ToString("n2")
-                    txtChange12.Text = CDec(CStr(BuyPrice12 - BuyPrice12U)).ToString("n2")
-                    txtChange13.Text = CDec(CStr(BuyPrice13 - BuyPrice13U)).ToString("n2")
-                    txtChange14.Text = CDec(CStr(BuyPrice14 - BuyPrice14U)).ToString("n2")
-                    txtChange15.Text = CDec(CStr(BuyPrice15 - BuyPrice15U)).ToString("n2")
-                    txtChange16.Text = CDec(CStr(BuyPrice16 - BuyPrice16U)).ToString("n2")
-                    txtChange17.Text = CDec(CStr(BuyPrice17 - BuyPrice17U)).ToString("n2")
-                    txtChange18.Text = CDec(CStr(BuyPrice18 - BuyPrice18U)).ToString("n2")
-                    txtChange19.Text = CDec(CStr(BuyPrice19 - BuyPrice19U)).ToString("n2")
-                    txtChange20.Text = CDec(CStr(BuyPrice20 - BuyPrice20U)).ToString("n2")
+                    ' The difference is shown with "n2". For example, 10.50 − 12.25 gives "-1.75".
+                    ' The colour step below parses this text again with CDec, so at that point it
+                    ' must still be a plain number.
+                    txtChange1.Text = (BuyPrice1 - BuyPrice1U).ToString("n2")
+                    txtChange2.Text = (BuyPrice2 - BuyPrice2U).ToString("n2")
+                    txtChange3.Text = (BuyPrice3 - BuyPrice3U).ToString("n2")
+                    txtChange4.Text = (BuyPrice4 - BuyPrice4U).ToString("n2")
+                    txtChange5.Text = (BuyPrice5 - BuyPrice5U).ToString("n2")
+                    txtChange6.Text = (BuyPrice6 - BuyPrice6U).ToString("n2")
+                    txtChange7.Text = (BuyPrice7 - BuyPrice7U).ToString("n2")
+                    txtChange8.Text = (BuyPrice8 - BuyPrice8U).ToString("n2")
+                    txtChange9.Text = (BuyPrice9 - BuyPrice9U).ToString("n2")
+                    txtChange10.Text = (BuyPrice10 - BuyPrice10U).ToString("n2")
+                    txtChange11.Text = (BuyPrice11 - BuyPrice11U).ToString("n2")
+                    txtChange12.Text = (BuyPrice12 - BuyPrice12U).ToString("n2")
+                    txtChange13.Text = (BuyPrice13 - BuyPrice13U).ToString("n2")
+                    txtChange14.Text = (BuyPrice14 - BuyPrice14U).ToString("n2")
+                    txtChange15.Text = (BuyPrice15 - BuyPrice15U).ToString("n2")
+                    txtChange16.Text = (BuyPrice16 - BuyPrice16U).ToString("n2")
+                    txtChange17.Text = (BuyPrice17 - BuyPrice17U).ToString("n2")
+                    txtChange18.Text = (BuyPrice18 - BuyPrice18U).ToString("n2")
+                    txtChange19.Text = (BuyPrice19 - BuyPrice19U).ToString("n2")
+                    txtChange20.Text = (BuyPrice20 - BuyPrice20U).ToString("n2")
 
 
                     'Kadar Mata Besok
@@ -706,26 +705,26 @@ Partial Public Class frmMain
 
                     ' The operands are swapped relative to the other branch, so the change is
                     ' always the series just updated minus the other one.
-                    txtChange1.Text = CDec(CStr(BuyPrice1U - BuyPrice1)).ToString("n2")
-                    txtChange2.Text = CDec(CStr(BuyPrice2U - BuyPrice2)).ToString("n2")
-                    txtChange3.Text = CDec(CStr(BuyPrice3U - BuyPrice3)).ToString("n2")
-                    txtChange4.Text = CDec(CStr(BuyPrice4U - BuyPrice4)).ToString("n2")
-                    txtChange5.Text = CDec(CStr(BuyPrice5U - BuyPrice5)).ToString("n2")
-                    txtChange6.Text = CDec(CStr(BuyPrice6U - BuyPrice6)).ToString("n2")
-                    txtChange7.Text = CDec(CStr(BuyPrice7U - BuyPrice7)).ToString("n2")
-                    txtChange8.Text = CDec(CStr(BuyPrice8U - BuyPrice8)).ToString("n2")
-                    txtChange9.Text = CDec(CStr(BuyPrice9U - BuyPrice9)).ToString("n2")
-                    txtChange10.Text = CDec(CStr(BuyPrice10U - BuyPrice10)).ToString("n2")
-                    txtChange11.Text = CDec(CStr(BuyPrice11U - BuyPrice11)).ToString("n2")
-                    txtChange12.Text = CDec(CStr(BuyPrice12U - BuyPrice12)).ToString("n2")
-                    txtChange13.Text = CDec(CStr(BuyPrice13U - BuyPrice13)).ToString("n2")
-                    txtChange14.Text = CDec(CStr(BuyPrice14U - BuyPrice14)).ToString("n2")
-                    txtChange15.Text = CDec(CStr(BuyPrice15U - BuyPrice15)).ToString("n2")
-                    txtChange16.Text = CDec(CStr(BuyPrice16U - BuyPrice16)).ToString("n2")
-                    txtChange17.Text = CDec(CStr(BuyPrice17U - BuyPrice17)).ToString("n2")
-                    txtChange18.Text = CDec(CStr(BuyPrice18U - BuyPrice18)).ToString("n2")
-                    txtChange19.Text = CDec(CStr(BuyPrice19U - BuyPrice19)).ToString("n2")
-                    txtChange20.Text = CDec(CStr(BuyPrice20U - BuyPrice20)).ToString("n2")
+                    txtChange1.Text = (BuyPrice1U - BuyPrice1).ToString("n2")
+                    txtChange2.Text = (BuyPrice2U - BuyPrice2).ToString("n2")
+                    txtChange3.Text = (BuyPrice3U - BuyPrice3).ToString("n2")
+                    txtChange4.Text = (BuyPrice4U - BuyPrice4).ToString("n2")
+                    txtChange5.Text = (BuyPrice5U - BuyPrice5).ToString("n2")
+                    txtChange6.Text = (BuyPrice6U - BuyPrice6).ToString("n2")
+                    txtChange7.Text = (BuyPrice7U - BuyPrice7).ToString("n2")
+                    txtChange8.Text = (BuyPrice8U - BuyPrice8).ToString("n2")
+                    txtChange9.Text = (BuyPrice9U - BuyPrice9).ToString("n2")
+                    txtChange10.Text = (BuyPrice10U - BuyPrice10).ToString("n2")
+                    txtChange11.Text = (BuyPrice11U - BuyPrice11).ToString("n2")
+                    txtChange12.Text = (BuyPrice12U - BuyPrice12).ToString("n2")
+                    txtChange13.Text = (BuyPrice13U - BuyPrice13).ToString("n2")
+                    txtChange14.Text = (BuyPrice14U - BuyPrice14).ToString("n2")
+                    txtChange15.Text = (BuyPrice15U - BuyPrice15).ToString("n2")
+                    txtChange16.Text = (BuyPrice16U - BuyPrice16).ToString("n2")
+                    txtChange17.Text = (BuyPrice17U - BuyPrice17).ToString("n2")
+                    txtChange18.Text = (BuyPrice18U - BuyPrice18).ToString("n2")
+                    txtChange19.Text = (BuyPrice19U - BuyPrice19).ToString("n2")
+                    txtChange20.Text = (BuyPrice20U - BuyPrice20).ToString("n2")
 
 
                     'Harga Stok Hari Ini Yang Akan Disave
@@ -889,7 +888,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange1.Text) < 0 Then
                 txtChange1.ForeColor = Color.Blue
                 PictureBox1.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange1.ForeColor = Color.Black
                 PictureBox1.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -900,7 +899,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange2.Text) < 0 Then
                 txtChange2.ForeColor = Color.Blue
                 PictureBox2.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange2.ForeColor = Color.Black
                 PictureBox2.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -910,7 +909,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange3.Text) < 0 Then
                 txtChange3.ForeColor = Color.Blue
                 PictureBox3.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange3.ForeColor = Color.Black
                 PictureBox3.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -920,7 +919,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange4.Text) < 0 Then
                 txtChange4.ForeColor = Color.Blue
                 PictureBox4.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange4.ForeColor = Color.Black
                 PictureBox4.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -930,7 +929,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange5.Text) < 0 Then
                 txtChange5.ForeColor = Color.Blue
                 PictureBox5.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange5.ForeColor = Color.Black
                 PictureBox5.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -940,7 +939,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange6.Text) < 0 Then
                 txtChange6.ForeColor = Color.Blue
                 PictureBox6.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange6.ForeColor = Color.Black
                 PictureBox6.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -950,7 +949,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange7.Text) < 0 Then
                 txtChange7.ForeColor = Color.Blue
                 PictureBox7.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange7.ForeColor = Color.Black
                 PictureBox7.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -960,7 +959,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange8.Text) < 0 Then
                 txtChange8.ForeColor = Color.Blue
                 PictureBox8.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange8.ForeColor = Color.Black
                 PictureBox8.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -970,7 +969,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange9.Text) < 0 Then
                 txtChange9.ForeColor = Color.Blue
                 PictureBox9.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange9.ForeColor = Color.Black
                 PictureBox9.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -980,7 +979,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange10.Text) < 0 Then
                 txtChange10.ForeColor = Color.Blue
                 PictureBox10.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange10.ForeColor = Color.Black
                 PictureBox10.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -990,7 +989,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange11.Text) < 0 Then
                 txtChange11.ForeColor = Color.Blue
                 PictureBox11.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange11.ForeColor = Color.Black
                 PictureBox11.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1000,7 +999,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange12.Text) < 0 Then
                 txtChange12.ForeColor = Color.Blue
                 PictureBox12.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange12.ForeColor = Color.Black
                 PictureBox12.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1010,7 +1009,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange13.Text) < 0 Then
                 txtChange13.ForeColor = Color.Blue
                 PictureBox13.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange13.ForeColor = Color.Black
                 PictureBox13.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1020,7 +1019,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange14.Text) < 0 Then
                 txtChange14.ForeColor = Color.Blue
                 PictureBox14.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange14.ForeColor = Color.Black
                 PictureBox14.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1030,7 +1029,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange15.Text) < 0 Then
                 txtChange15.ForeColor = Color.Blue
                 PictureBox15.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange15.ForeColor = Color.Black
                 PictureBox15.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1040,7 +1039,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange16.Text) < 0 Then
                 txtChange16.ForeColor = Color.Blue
                 PictureBox16.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange16.ForeColor = Color.Black
                 PictureBox16.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1050,7 +1049,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange17.Text) < 0 Then
                 txtChange17.ForeColor = Color.Blue
                 PictureBox17.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange17.ForeColor = Color.Black
                 PictureBox17.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1060,7 +1059,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange18.Text) < 0 Then
                 txtChange18.ForeColor = Color.Blue
                 PictureBox18.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange18.ForeColor = Color.Black
                 PictureBox18.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1070,7 +1069,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange19.Text) < 0 Then
                 txtChange19.ForeColor = Color.Blue
                 PictureBox19.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange19.ForeColor = Color.Black
                 PictureBox19.BackgroundImage = PicUnchanged.BackgroundImage
             End If
@@ -1080,7 +1079,7 @@ Partial Public Class frmMain
             ElseIf CDec(txtChange20.Text) < 0 Then
                 txtChange20.ForeColor = Color.Blue
                 PictureBox20.BackgroundImage = PicDecrease.BackgroundImage
-            Else 'flat/censored
+            Else 'flat
                 txtChange20.ForeColor = Color.Black
                 PictureBox20.BackgroundImage = PicUnchanged.BackgroundImage
             End If
