@@ -48,7 +48,7 @@ Partial Public Class frmMain
     Dim ChangeSwitch As Boolean = True
     'True while the in-game clock is paused from PicTime
     Dim ClockPaused As Boolean = False
-    'Numbers at the end of each company is the number of items bought. This can be used to create Rare Items. 
+    'Strength of each market event: every use of its cheat code adds one, and 0 means the event is off.
     Public SamsungAppleSue As Integer = 0
     Public TsunamiJapan As Integer = 0
     Public FastfoodBoom As Integer = 0
